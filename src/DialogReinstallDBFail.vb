@@ -1,0 +1,20 @@
+''' <summary>
+''' Answer goes in G_DialogReInstallDB: 1 for OK, 2 for Cancel. Closing by the title bar leaves it
+''' unchanged.
+''' </summary>
+Public Class DialogReinstallDBFail
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        G_DialogReInstallDB = 1
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        G_DialogReInstallDB = 2
+        Me.Close()
+    End Sub
+
+    Private Sub DialogReinstallDB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class

@@ -1,0 +1,34 @@
+Public Class FrmDayTripReport
+
+    Private Sub FrmDayTripReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Kayak_JournalTableAdapter.Fill(Me.Kayak_Journal_DataSet.Kayak_Journal)
+
+        Me.ReportViewer1.RefreshReport()
+    End Sub
+
+    Private Sub ByTripTitleToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByTripTitleToolStripButton.Click
+        Dim retQuery As String
+        Dim query As String = TitlevariableToolStripTextBox.Text
+        ' Wraps the fragment in % wildcards and leaves the result in the box, so "Skye" becomes
+        ' "%Skye%".
+        retQuery = "%" & query & "%"          ' This is a parameter for an SQL select query
+        TitlevariableToolStripTextBox.Text = retQuery
+
+Try
+' Refills the table the report is bound to; on failure the report still redraws.
+Me.Kayak_JournalTableAdapter.ByTripTitle(Me.Kayak_Journal_DataSet.Kayak_Journal, TitlevariableToolStripTextBox.Text)
+Catch ex As Exception
+    MessageBox.Show(ex.Message)
+End Try
+
+        Me.ReportViewer1.RefreshReport()
+
+    End Sub
+
+    ''' <summary>
+    ''' Clears the previous wrapped pattern before new input.
+    ''' </summary>
+    Private Sub TitlevariableToolStripTextBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TitlevariableToolStripTextBox.Click
+        TitlevariableToolStripTextBox.Text = ""
+    End Sub
+End Class
