@@ -24,10 +24,10 @@ Partial Class FrmFindATrip
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmFindATrip))
-        Me.Find_A_Trip_DataSet = New Kayak_Journal.Find_A_Trip_DataSet()
+        Me.Find_A_Trip_DataSet = New Kayak_Journal.Kayak_Journal_DataSet()
         Me.Kayak_JournalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Kayak_JournalTableAdapter = New Kayak_Journal.Find_A_Trip_DataSetTableAdapters.Kayak_JournalTableAdapter()
-        Me.TableAdapterManager = New Kayak_Journal.Find_A_Trip_DataSetTableAdapters.TableAdapterManager()
+        Me.Kayak_JournalTableAdapter = New Kayak_Journal.Kayak_Journal_DataSetTableAdapters.Kayak_JournalTableAdapter()
+        Me.TableAdapterManager = New Kayak_Journal.Kayak_Journal_DataSetTableAdapters.TableAdapterManager()
         Me.Kayak_JournalDataGridView = New System.Windows.Forms.DataGridView()
         Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
@@ -63,7 +63,7 @@ Partial Class FrmFindATrip
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.Kayak_JournalTableAdapter = Me.Kayak_JournalTableAdapter
-        Me.TableAdapterManager.UpdateOrder = Kayak_Journal.Find_A_Trip_DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = Kayak_Journal.Kayak_Journal_DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'Kayak_JournalDataGridView
         '
@@ -177,10 +177,10 @@ Partial Class FrmFindATrip
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Find_A_Trip_DataSet As Kayak_Journal.Find_A_Trip_DataSet
+    Friend WithEvents Find_A_Trip_DataSet As Kayak_Journal.Kayak_Journal_DataSet
     Friend WithEvents Kayak_JournalBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Kayak_JournalTableAdapter As Kayak_Journal.Find_A_Trip_DataSetTableAdapters.Kayak_JournalTableAdapter
-    Friend WithEvents TableAdapterManager As Kayak_Journal.Find_A_Trip_DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Kayak_JournalTableAdapter As Kayak_Journal.Kayak_Journal_DataSetTableAdapters.Kayak_JournalTableAdapter
+    Friend WithEvents TableAdapterManager As Kayak_Journal.Kayak_Journal_DataSetTableAdapters.TableAdapterManager
     Friend WithEvents Kayak_JournalDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox

@@ -1,0 +1,82 @@
+''' <summary>
+''' Starts the journal as its Sub Main does (My.MyApplication, splash screen, then Form1) on a
+''' thread of its own, and runs test steps on that thread, where the program's forms live.
+''' </summary>
+Friend Class TheProgram
+    Implements IDisposable
+
+    Public Application As Kayak_Journal.My.MyApplication
+    Private ReadOnly _thread As Thread
+    Private _failure As Exception
+
+    Public Sub New()
+        Dim created As New ManualResetEvent(False)
+        _thread = New Thread(Sub()
+                                 Try
+                                     Application = New Kayak_Journal.My.MyApplication()
+                                     created.Set()
+                                     Application.Run(New String() {})
+                                 Catch ex As Exception
+                                     _failure = ex
+                                     created.Set()
+                                 End Try
+                             End Sub)
+        _thread.SetApartmentState(ApartmentState.STA)
+        _thread.IsBackground = True
+        _thread.Start()
+        created.WaitOne()
+        WaitFor(Function()
+                    If System.Windows.Forms.Application.OpenForms.OfType(Of Kayak_Journal.SplashScreen1)().Any() Then SawSplashScreen = True
+                    Dim main = Application.ApplicationContext.MainForm
+                    Return _failure IsNot Nothing OrElse (main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible)
+                End Function, 60)
+        If _failure IsNot Nothing Then Throw New Exception("The program did not start", _failure)
+    End Sub
+
+    ' Whether the splash screen was seen while the program started.
+    Public SawSplashScreen As Boolean
+
+    Public ReadOnly Property Form1 As Kayak_Journal.Form1
+        Get
+            Return CType(Application.ApplicationContext.MainForm, Kayak_Journal.Form1)
+        End Get
+    End Property
+
+    ' Runs a step on the program's thread.
+    Public Function Run(Of T)(ByVal work As Func(Of T)) As T
+        Return CType(Form1.Invoke(work), T)
+    End Function
+
+    Public Sub Run(ByVal work As Action)
+        Form1.Invoke(work)
+    End Sub
+
+    ' The form of that type that the program has open, if any.
+    Public Function OpenForm(Of T As Form)() As T
+        Return Run(Function() System.Windows.Forms.Application.OpenForms.OfType(Of T)().FirstOrDefault())
+    End Function
+
+    Public Shared Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        While Not condition() AndAlso DateTime.Now < until
+            Thread.Sleep(100)
+        End While
+    End Sub
+
+    Public ReadOnly Property Closed As Boolean
+        Get
+            Return Not _thread.IsAlive
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _thread.IsAlive Then
+            Try
+                Run(Sub() Form1.Close())
+            Catch ex As ObjectDisposedException
+            Catch ex As InvalidOperationException
+            End Try
+            _thread.Join(30000)
+        End If
+    End Sub
+End Class
