@@ -1,11 +1,19 @@
 #!/usr/bin/env bash
-# Builds and starts the journal with the stand-ins it needs (see README).
+# Builds and starts the journal with the stand-ins it needs (see README): the SQL Server stand-in
+# on the program's folder, and stubs/ on PATH for IExplore.exe.
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src/KayakJournal.vbproj -c Release
+dotnet build stubs/SqlServer -c Release
+out=src/bin/Release/net48
+dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll 14330 "$out" &
+sql=$!
+trap 'kill $sql' EXIT
+sleep 2
 export MONO_IOMAP=all
+export PATH="$PWD/stubs:$PATH"
 if [ -n "${DISPLAY:-}" ]; then
-    mono src/bin/Release/net48/KayakJournal.exe
+    mono "$out/KayakJournal.exe"
 else
-    xvfb-run -a mono src/bin/Release/net48/KayakJournal.exe
+    xvfb-run -a mono "$out/KayakJournal.exe"
 fi

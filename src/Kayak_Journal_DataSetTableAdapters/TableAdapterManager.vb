@@ -79,8 +79,13 @@ Namespace Kayak_Journal_DataSetTableAdapters
                 Else
                     states = New DataViewRowState() {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
                 End If
+                ' Each kind of change is picked before any is written, since writing one changes
+                ' the state of its row.
+                Dim changes As New List(Of DataRow())
                 For Each state As DataViewRowState In states
-                    Dim rows() As DataRow = dataSet.Kayak_Journal.Select(Nothing, Nothing, state)
+                    changes.Add(dataSet.Kayak_Journal.Select(Nothing, Nothing, state))
+                Next
+                For Each rows() As DataRow In changes
                     If rows.Length > 0 Then
                         result += adapter.Update(rows)
                         written.AddRange(rows)

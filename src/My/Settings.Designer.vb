@@ -489,7 +489,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;AttachDbFilename=|DataDirectory|\Database1.mdf;User ID=kayak;Password=kayak;Encrypt=False;Pooling=False")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;AttachDbFilename=Database1.mdf;User ID=kayak;Password=kayak;Encrypt=False;Pooling=False")> _
         Public ReadOnly Property Database1ConnectionString() As String
             Get
                 Return CType(Me("Database1ConnectionString"), String)

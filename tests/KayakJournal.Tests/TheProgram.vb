@@ -9,6 +9,15 @@ Friend Class TheProgram
     Private ReadOnly _thread As Thread
     Private _failure As Exception
 
+    ' The database file that the SQL Server stand-in opens for the program.
+    Public Shared ReadOnly Database As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database1.mdf")
+
+    ' Starts the program on an empty database.
+    Public Shared Function OnEmptyDatabase() As TheProgram
+        File.Delete(Database)
+        Return New TheProgram()
+    End Function
+
     Public Sub New()
         Dim created As New ManualResetEvent(False)
         _thread = New Thread(Sub()
@@ -28,7 +37,9 @@ Friend Class TheProgram
         WaitFor(Function()
                     If System.Windows.Forms.Application.OpenForms.OfType(Of Kayak_Journal.SplashScreen1)().Any() Then SawSplashScreen = True
                     Dim main = Application.ApplicationContext.MainForm
-                    Return _failure IsNot Nothing OrElse (main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible)
+                    ' The splash screen closes once Form1's Load has run.
+                    Return _failure IsNot Nothing OrElse (SawSplashScreen AndAlso main IsNot Nothing AndAlso main.Visible AndAlso
+                        Not System.Windows.Forms.Application.OpenForms.OfType(Of Kayak_Journal.SplashScreen1)().Any())
                 End Function, 60)
         If _failure IsNot Nothing Then Throw New Exception("The program did not start", _failure)
     End Sub
@@ -50,6 +61,37 @@ Friend Class TheProgram
     Public Sub Run(ByVal work As Action)
         Form1.Invoke(work)
     End Sub
+
+    ' Starts a step that opens a modal dialog, without waiting for it; Finish waits for it.
+    Public Function Begin(ByVal work As Action) As IAsyncResult
+        Return Form1.BeginInvoke(work)
+    End Function
+
+    Public Sub Finish(ByVal pending As IAsyncResult)
+        Form1.EndInvoke(pending)
+    End Sub
+
+    ' Waits for an open form with a button of that text, and clicks it.
+    Public Sub Answer(ByVal buttonText As String)
+        Dim button As Button = Nothing
+        WaitFor(Function()
+                    button = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().
+                        SelectMany(Function(f) Buttons(f)).
+                        FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = buttonText)
+                    Return button IsNot Nothing
+                End Function)
+        Assert.True(button IsNot Nothing, "No dialog with a " & buttonText & " button opened")
+        button.Invoke(New Action(AddressOf button.PerformClick))
+    End Sub
+
+    Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Button)
+        Dim found As New List(Of Button)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is Button Then found.Add(CType(child, Button))
+            found.AddRange(Buttons(child))
+        Next
+        Return found
+    End Function
 
     ' The form of that type that the program has open, if any.
     Public Function OpenForm(Of T As Form)() As T

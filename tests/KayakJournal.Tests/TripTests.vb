@@ -1,0 +1,113 @@
+Imports Kayak_Journal.Kayak_Journal_DataSetTableAdapters
+
+' Jobs J2-J4 through Form1, against the SQL Server stand-in.
+Public Class TripTests
+
+    Private Shared Function Saved() As Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable
+        Return New Kayak_JournalTableAdapter().GetData()
+    End Function
+
+    Private Shared Sub AddTrip(ByVal program As TheProgram, ByVal title As String, ByVal text As String)
+        program.Run(Sub()
+                        Dim form = program.Form1
+                        form.BindingNavigatorAddNewItem.PerformClick()
+                        form.TitleTextBox.Text = title
+                        form.DateTextBox.Text = "2025-06-14"
+                        form.RichTextBox1.Text = text
+                        form.Kayak_JournalBindingNavigatorSaveItem.PerformClick()
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnAddedTripIsSavedWithItsFormattedText()
+        Using program = TheProgram.OnEmptyDatabase()
+            AddTrip(program, "Round Skye", "Calm all day")
+        End Using
+        Dim trip = Saved().Single()
+        Assert.Equal("Round Skye", trip.Title)
+        Assert.Equal("Calm all day", trip.Equipment)
+        Assert.StartsWith("{\rtf", trip.MainText)
+        Assert.Contains("Calm all day", trip.MainText)
+        Assert.Equal(New Date(2025, 6, 14), trip._Date)
+
+        ' At the next start the trip and its text are shown.
+        Using program As New TheProgram()
+            Assert.Equal("Round Skye", program.Run(Function() program.Form1.TitleTextBox.Text))
+            Assert.Equal("Calm all day", program.Run(Function() program.Form1.RichTextBox1.Text.TrimEnd()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BrowsingShowsEachTripsOwnTextAndKeepsWhatWasTyped()
+        Using program = TheProgram.OnEmptyDatabase()
+            AddTrip(program, "First", "first text")
+            AddTrip(program, "Second", "second text")
+            program.Run(Sub()
+                            Dim form = program.Form1
+                            form.BindingNavigatorMovePreviousItem.PerformClick()
+                            Assert.Equal("First", form.TitleTextBox.Text)
+                            Assert.Equal("first text", form.RichTextBox1.Text.TrimEnd())
+                            form.RichTextBox1.Text = "first text, edited"
+                            form.BindingNavigatorMoveLastItem.PerformClick()
+                            Assert.Equal("Second", form.TitleTextBox.Text)
+                            Assert.Equal("second text", form.RichTextBox1.Text.TrimEnd())
+                            form.BindingNavigatorMovePreviousItem.PerformClick()
+                            Assert.Equal("first text, edited", form.RichTextBox1.Text.TrimEnd())
+                            form.BindingNavigatorMoveNextItem.PerformClick()
+                            Assert.Equal("second text", form.RichTextBox1.Text.TrimEnd())
+                            form.TitleTextBox.Text = "Second, renamed"
+                            form.Kayak_JournalBindingNavigatorSaveItem.PerformClick()
+                        End Sub)
+        End Using
+        Dim trips = Saved()
+        Assert.Equal({"First", "Second, renamed"}, trips.Select(Function(t) t.Title).ToArray())
+        Assert.Equal("first text, edited", trips(0).Equipment.TrimEnd())
+    End Sub
+
+    <Fact>
+    Public Sub DeleteThenSaveRemovesTheTrip()
+        Using program = TheProgram.OnEmptyDatabase()
+            AddTrip(program, "Kept", "a")
+            AddTrip(program, "Deleted", "b")
+            Dim deleting = program.Begin(Sub() program.Form1.ToolStripButton2.PerformClick())
+            program.Answer("OK")
+            program.Finish(deleting)
+            program.Run(Sub() program.Form1.Kayak_JournalBindingNavigatorSaveItem.PerformClick())
+        End Using
+        Assert.Equal({"Kept"}, Saved().Select(Function(t) t.Title).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ByTripTitleReturnsOnlyMatchingTitles()
+        Using program = TheProgram.OnEmptyDatabase()
+            AddTrip(program, "Loch Hourn", "")
+            AddTrip(program, "Sound of Sleat", "")
+        End Using
+        Dim table As New Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable
+        Call New Kayak_JournalTableAdapter().ByTripTitle(table, "%hour%")
+        Assert.Equal({"Loch Hourn"}, table.Select(Function(t) t.Title).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub AnUpdateThatFailsPartWayLeavesTheDatabaseAsItWas()
+        Using program = TheProgram.OnEmptyDatabase()
+            AddTrip(program, "Changed behind", "")
+        End Using
+        Dim data As New Kayak_Journal.Kayak_Journal_DataSet
+        Dim adapter As New Kayak_JournalTableAdapter()
+        adapter.Fill(data.Kayak_Journal)
+        ' Another user changes the trip's date after it was read.
+        Dim other = adapter.GetData()
+        other(0)._Date = New Date(2020, 1, 1)
+        adapter.Update(other)
+
+        data.Kayak_Journal(0).Title = "Edited here"
+        data.Kayak_Journal.AddKayak_JournalRow(data.Kayak_Journal.NewKayak_JournalRow())
+        data.Kayak_Journal(1).Title = "New here"
+        Dim manager As New TableAdapterManager With {.Kayak_JournalTableAdapter = New Kayak_JournalTableAdapter()}
+        Assert.Throws(Of DBConcurrencyException)(Sub() manager.UpdateAll(data))
+
+        Assert.Equal({"Changed behind"}, Saved().Select(Function(t) t.Title).ToArray())
+        Assert.True(data.HasChanges())
+    End Sub
+End Class
