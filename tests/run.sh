@@ -12,5 +12,5 @@ sql=$!
 trap 'kill $sql' EXIT
 sleep 2
 export MONO_IOMAP=all
-xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+timeout 1200 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
     "$out/KayakJournal.Tests.dll" -parallel none "$@"

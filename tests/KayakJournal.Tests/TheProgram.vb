@@ -62,6 +62,31 @@ Friend Class TheProgram
         Form1.Invoke(work)
     End Sub
 
+    ' Adds a trip with Add new, its boxes and Save Data.
+    Public Sub AddTrip(ByVal title As String, ByVal text As String)
+        Run(Sub()
+                Form1.BindingNavigatorAddNewItem.PerformClick()
+                Form1.TitleTextBox.Text = title
+                Form1.DateTextBox.Text = "2025-06-14"
+                Form1.RichTextBox1.Text = text
+                Form1.Kayak_JournalBindingNavigatorSaveItem.PerformClick()
+            End Sub)
+    End Sub
+
+    ' Picks a file in the open file dialog that a step has opened.
+    Public Sub ChooseFile(ByVal fileName As String)
+        Dim box As ComboBox = Nothing
+        WaitFor(Function()
+                    box = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().
+                        SelectMany(Function(f) Descendants(f)).OfType(Of ComboBox)().
+                        FirstOrDefault(Function(c) c.FindForm() IsNot Form1 AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                    Return box IsNot Nothing
+                End Function)
+        Assert.True(box IsNot Nothing, "No file dialog opened")
+        box.Invoke(New Action(Sub() box.Text = fileName))
+        Answer("Open")
+    End Sub
+
     ' Starts a step that opens a modal dialog, without waiting for it; Finish waits for it.
     Public Function Begin(ByVal work As Action) As IAsyncResult
         Return Form1.BeginInvoke(work)
@@ -85,10 +110,14 @@ Friend Class TheProgram
     End Sub
 
     Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Button)
-        Dim found As New List(Of Button)
+        Return Descendants(parent).OfType(Of Button)()
+    End Function
+
+    Public Shared Function Descendants(ByVal parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
         For Each child As Control In parent.Controls
-            If TypeOf child Is Button Then found.Add(CType(child, Button))
-            found.AddRange(Buttons(child))
+            found.Add(child)
+            found.AddRange(Descendants(child))
         Next
         Return found
     End Function

@@ -7,21 +7,10 @@ Public Class TripTests
         Return New Kayak_JournalTableAdapter().GetData()
     End Function
 
-    Private Shared Sub AddTrip(ByVal program As TheProgram, ByVal title As String, ByVal text As String)
-        program.Run(Sub()
-                        Dim form = program.Form1
-                        form.BindingNavigatorAddNewItem.PerformClick()
-                        form.TitleTextBox.Text = title
-                        form.DateTextBox.Text = "2025-06-14"
-                        form.RichTextBox1.Text = text
-                        form.Kayak_JournalBindingNavigatorSaveItem.PerformClick()
-                    End Sub)
-    End Sub
-
     <Fact>
     Public Sub AnAddedTripIsSavedWithItsFormattedText()
         Using program = TheProgram.OnEmptyDatabase()
-            AddTrip(program, "Round Skye", "Calm all day")
+            program.AddTrip("Round Skye", "Calm all day")
         End Using
         Dim trip = Saved().Single()
         Assert.Equal("Round Skye", trip.Title)
@@ -40,8 +29,8 @@ Public Class TripTests
     <Fact>
     Public Sub BrowsingShowsEachTripsOwnTextAndKeepsWhatWasTyped()
         Using program = TheProgram.OnEmptyDatabase()
-            AddTrip(program, "First", "first text")
-            AddTrip(program, "Second", "second text")
+            program.AddTrip("First", "first text")
+            program.AddTrip("Second", "second text")
             program.Run(Sub()
                             Dim form = program.Form1
                             form.BindingNavigatorMovePreviousItem.PerformClick()
@@ -67,8 +56,8 @@ Public Class TripTests
     <Fact>
     Public Sub DeleteThenSaveRemovesTheTrip()
         Using program = TheProgram.OnEmptyDatabase()
-            AddTrip(program, "Kept", "a")
-            AddTrip(program, "Deleted", "b")
+            program.AddTrip("Kept", "a")
+            program.AddTrip("Deleted", "b")
             Dim deleting = program.Begin(Sub() program.Form1.ToolStripButton2.PerformClick())
             program.Answer("OK")
             program.Finish(deleting)
@@ -80,8 +69,8 @@ Public Class TripTests
     <Fact>
     Public Sub ByTripTitleReturnsOnlyMatchingTitles()
         Using program = TheProgram.OnEmptyDatabase()
-            AddTrip(program, "Loch Hourn", "")
-            AddTrip(program, "Sound of Sleat", "")
+            program.AddTrip("Loch Hourn", "")
+            program.AddTrip("Sound of Sleat", "")
         End Using
         Dim table As New Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable
         Call New Kayak_JournalTableAdapter().ByTripTitle(table, "%hour%")
@@ -91,7 +80,7 @@ Public Class TripTests
     <Fact>
     Public Sub AnUpdateThatFailsPartWayLeavesTheDatabaseAsItWas()
         Using program = TheProgram.OnEmptyDatabase()
-            AddTrip(program, "Changed behind", "")
+            program.AddTrip("Changed behind", "")
         End Using
         Dim data As New Kayak_Journal.Kayak_Journal_DataSet
         Dim adapter As New Kayak_JournalTableAdapter()
