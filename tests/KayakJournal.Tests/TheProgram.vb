@@ -143,7 +143,13 @@ Friend Class TheProgram
     Public Sub Dispose() Implements IDisposable.Dispose
         If _thread.IsAlive Then
             Try
-                Run(Sub() Form1.Close())
+                Run(Sub()
+                        ' The other windows the test opened are closed first, then the program.
+                        For Each other In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form1).ToList()
+                            other.Close()
+                        Next
+                        Form1.Close()
+                    End Sub)
             Catch ex As ObjectDisposedException
             Catch ex As InvalidOperationException
             End Try
