@@ -78,6 +78,7 @@ Public Class MediaTests
             program.Run(Sub() map.ToolStripButton1.PerformClick())
             Assert.NotNull(program.OpenForm(Of Kayak_Journal.FrmHelpCreateMap)())
             program.Run(Sub() map.ToolStripButton2.PerformClick())
+            TheProgram.WaitFor(Function() program.OpenForm(Of Kayak_Journal.FrmDrawMap)() Is Nothing, 5)
             Assert.Null(program.OpenForm(Of Kayak_Journal.FrmDrawMap)())
         End Using
     End Sub
