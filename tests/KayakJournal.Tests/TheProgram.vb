@@ -18,7 +18,9 @@ Friend Class TheProgram
         Return New TheProgram()
     End Function
 
-    Public Sub New()
+    ' whileStarting runs as soon as the program's thread is going, before Form1 is shown, to
+    ' answer the dialogs of its start.
+    Public Sub New(Optional ByVal whileStarting As Action(Of TheProgram) = Nothing)
         Dim created As New ManualResetEvent(False)
         _thread = New Thread(Sub()
                                  Try
@@ -34,6 +36,7 @@ Friend Class TheProgram
         _thread.IsBackground = True
         _thread.Start()
         created.WaitOne()
+        If whileStarting IsNot Nothing Then whileStarting(Me)
         WaitFor(Function()
                     If System.Windows.Forms.Application.OpenForms.OfType(Of Kayak_Journal.SplashScreen1)().Any() Then SawSplashScreen = True
                     Dim main = Application.ApplicationContext.MainForm
@@ -96,8 +99,8 @@ Friend Class TheProgram
         Form1.EndInvoke(pending)
     End Sub
 
-    ' Waits for an open form with a button of that text, and clicks it.
-    Public Sub Answer(ByVal buttonText As String)
+    ' Waits for an open form with a button of that text, clicks it and gives that form.
+    Public Function Answer(ByVal buttonText As String) As Form
         Dim button As Button = Nothing
         WaitFor(Function()
                     button = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().
@@ -106,8 +109,10 @@ Friend Class TheProgram
                     Return button IsNot Nothing
                 End Function)
         Assert.True(button IsNot Nothing, "No dialog with a " & buttonText & " button opened")
+        Dim dialog = button.FindForm()
         button.Invoke(New Action(AddressOf button.PerformClick))
-    End Sub
+        Return dialog
+    End Function
 
     Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Button)
         Return Descendants(parent).OfType(Of Button)()
