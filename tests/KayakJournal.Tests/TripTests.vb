@@ -22,7 +22,7 @@ Public Class TripTests
         ' At the next start the trip and its text are shown.
         Using program As New TheProgram()
             Assert.Equal("Round Skye", program.Run(Function() program.Form1.TitleTextBox.Text))
-            Assert.Equal("Calm all day", program.Run(Function() program.Form1.RichTextBox1.Text.TrimEnd()))
+            Assert.Equal("Calm all day", program.Run(Function() program.Form1.RichTextBox1.Text))
         End Using
     End Sub
 
@@ -35,22 +35,22 @@ Public Class TripTests
                             Dim form = program.Form1
                             form.BindingNavigatorMovePreviousItem.PerformClick()
                             Assert.Equal("First", form.TitleTextBox.Text)
-                            Assert.Equal("first text", form.RichTextBox1.Text.TrimEnd())
+                            Assert.Equal("first text", form.RichTextBox1.Text)
                             form.RichTextBox1.Text = "first text, edited"
                             form.BindingNavigatorMoveLastItem.PerformClick()
                             Assert.Equal("Second", form.TitleTextBox.Text)
-                            Assert.Equal("second text", form.RichTextBox1.Text.TrimEnd())
+                            Assert.Equal("second text", form.RichTextBox1.Text)
                             form.BindingNavigatorMovePreviousItem.PerformClick()
-                            Assert.Equal("first text, edited", form.RichTextBox1.Text.TrimEnd())
+                            Assert.Equal("first text, edited", form.RichTextBox1.Text)
                             form.BindingNavigatorMoveNextItem.PerformClick()
-                            Assert.Equal("second text", form.RichTextBox1.Text.TrimEnd())
+                            Assert.Equal("second text", form.RichTextBox1.Text)
                             form.TitleTextBox.Text = "Second, renamed"
                             form.Kayak_JournalBindingNavigatorSaveItem.PerformClick()
                         End Sub)
         End Using
         Dim trips = Saved()
         Assert.Equal({"First", "Second, renamed"}, trips.Select(Function(t) t.Title).ToArray())
-        Assert.Equal("first text, edited", trips(0).Equipment.TrimEnd())
+        Assert.Equal("first text, edited", trips(0).Equipment)
     End Sub
 
     <Fact>

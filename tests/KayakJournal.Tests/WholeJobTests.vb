@@ -34,6 +34,7 @@ Public Class WholeJobTests
         Dim copy = Trips()(1)
         Assert.Equal("Original", copy.Title)
         Assert.Equal("Sunny", copy.Weather)
+        Assert.Equal(New Date(2025, 6, 14), copy._Date)
         Assert.True(copy.IsDistanceNull OrElse copy.Distance = "")
     End Sub
 
@@ -55,7 +56,7 @@ Public Class WholeJobTests
                         End Sub)
             TheProgram.WaitFor(Function() program.Run(Function() program.Form1.TitleTextBox.Text) = "Second", 5)
             Assert.Equal("Second", program.Run(Function() program.Form1.TitleTextBox.Text))
-            Assert.Equal("second text", program.Run(Function() program.Form1.RichTextBox1.Text.TrimEnd()))
+            Assert.Equal("second text", program.Run(Function() program.Form1.RichTextBox1.Text))
         End Using
     End Sub
 
