@@ -20,7 +20,8 @@ Public Class FrmFindATrip
     End Sub
 
 
-    Private Sub Kayak_JournalDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kayak_JournalDataGridView.CellContentDoubleClick
+    Private Sub Kayak_JournalDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Kayak_JournalDataGridView.CellContentDoubleClick, Kayak_JournalDataGridView.CellDoubleClick
+        ' Mono raises CellDoubleClick only, so both events lead here.
         ' The main form's position box is focused first, so the later move to its title box
         ' commits the copied position.
         My.Forms.Form1.BindingNavigatorPositionItem.Focus()

@@ -51,7 +51,7 @@ Public Class WholeJobTests
             program.Run(Sub()
                             Dim grid = finder.Kayak_JournalDataGridView
                             grid.CurrentCell = grid.Rows(1).Cells(0)
-                            Dim doubleClick = GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                            Dim doubleClick = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                             doubleClick.Invoke(grid, {New DataGridViewCellEventArgs(0, 1)})
                         End Sub)
             TheProgram.WaitFor(Function() program.Run(Function() program.Form1.TitleTextBox.Text) = "Second", 5)
@@ -117,6 +117,7 @@ Public Class WholeJobTests
             settings.Reload()
             Assert.Equal(PictureBoxSizeMode.StretchImage, settings.Image1SizeMode)
             Assert.False(settings.TabConImage1TextVisible)
+            Assert.Equal("User Defined 1:", settings.Define_Label_1)
             Using program As New TheProgram()
                 Assert.Equal(PictureBoxSizeMode.StretchImage, program.Run(Function() program.Form1.PictureBox1.SizeMode))
             End Using
