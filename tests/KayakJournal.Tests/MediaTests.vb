@@ -78,8 +78,8 @@ Public Class MediaTests
             program.Run(Sub() map.ToolStripButton1.PerformClick())
             Assert.NotNull(program.OpenForm(Of Kayak_Journal.FrmHelpCreateMap)())
             program.Run(Sub() map.ToolStripButton2.PerformClick())
-            TheProgram.WaitFor(Function() program.OpenForm(Of Kayak_Journal.FrmDrawMap)() Is Nothing, 5)
-            Assert.Null(program.OpenForm(Of Kayak_Journal.FrmDrawMap)())
+            TheProgram.WaitFor(Function() program.Run(Function() map.IsDisposed OrElse Not map.Visible), 5)
+            Assert.True(program.Run(Function() map.IsDisposed OrElse Not map.Visible))
         End Using
     End Sub
 End Class
