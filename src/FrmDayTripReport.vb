@@ -1,6 +1,10 @@
 Public Class FrmDayTripReport
 
     Private Sub FrmDayTripReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono lays a tool strip's text box out to the width of its text, none while it is empty;
+        ' the filter box keeps the width of 200 that the designer gives it.
+        TitlevariableToolStripTextBox.TextBox.MinimumSize = New Size(200, 0)
+        ByTripTitleToolStrip.PerformLayout()
         Me.Kayak_JournalTableAdapter.Fill(Me.Kayak_Journal_DataSet.Kayak_Journal)
 
         Me.ReportViewer1.RefreshReport()

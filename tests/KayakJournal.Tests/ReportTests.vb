@@ -9,6 +9,8 @@ Public Class ReportTests
             program.Run(Sub() program.Form1.DayTripReportToolStripMenuItem.PerformClick())
             Dim report = program.OpenForm(Of Kayak_Journal.FrmDayTripReport)()
             Assert.NotNull(report)
+            ' The filter box has room to type in.
+            Assert.True(program.Run(Function() report.TitlevariableToolStripTextBox.Width) >= 200)
             Dim shown = Function() program.Run(Function() report.ReportViewer1.RenderedText)
             Assert.Contains("Round Skye", shown())
             Assert.Contains("Loch Hourn", shown())
