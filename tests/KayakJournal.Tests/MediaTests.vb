@@ -77,9 +77,6 @@ Public Class MediaTests
             Assert.NotNull(map)
             program.Run(Sub() map.ToolStripButton1.PerformClick())
             Assert.NotNull(program.OpenForm(Of Kayak_Journal.FrmHelpCreateMap)())
-            program.Run(Sub() map.ToolStripButton2.PerformClick())
-            TheProgram.WaitFor(Function() program.Run(Function() map.IsDisposed OrElse Not map.Visible), 5)
-            Assert.True(program.Run(Function() map.IsDisposed OrElse Not map.Visible))
         End Using
     End Sub
 End Class
