@@ -263,7 +263,8 @@ Public Class ResultSet
         End While
         Dim kinds(reader.FieldCount - 1) As Kind
         For i = 0 To reader.FieldCount - 1
-            kinds(i) = ColumnKind(reader.GetDataTypeName(i), rows.Select(Function(r) r(i)).FirstOrDefault(Function(v) v IsNot DBNull.Value))
+            Dim column = i
+            kinds(i) = ColumnKind(reader.GetDataTypeName(i), rows.Select(Function(r) r(column)).FirstOrDefault(Function(v) v IsNot DBNull.Value))
         Next
 
         answer.Byte1(&H81)

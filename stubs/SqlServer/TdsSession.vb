@@ -23,8 +23,8 @@ Public Class TdsSession
     Private Const DoneAttention As Short = &H20
 
     ' Latin1_General_CI_AS: the collation of the text this stand-in sends and expects.
-    Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
-    Private Shared ReadOnly Latin1 As Encoding = Encoding.GetEncoding(1252)
+    Friend Shared ReadOnly TextCollation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
+    Friend Shared ReadOnly TextEncoding As Encoding = Encoding.GetEncoding(1252)
 
     Private ReadOnly _client As TcpClient
     Private ReadOnly _stream As NetworkStream
@@ -155,7 +155,7 @@ Public Class TdsSession
         End Try
         If database = "" Then database = IO.Path.GetFileNameWithoutExtension(file)
         answer.EnvChange(1, database, "master")
-        answer.EnvChangeBytes(7, Collation, New Byte() {})
+        answer.EnvChangeBytes(7, TextCollation, New Byte() {})
         answer.EnvChange(4, _packetSize.ToString(), _packetSize.ToString())
         ' LOGINACK: SQL interface, TDS 7.4, program name and version
         Dim ack As New TdsWriter
@@ -312,16 +312,4 @@ Public Class TdsSession
         If current.ToString().Trim() <> "" Then result.Add(current.ToString().Trim())
         Return result
     End Function
-
-    Friend Shared ReadOnly Property TextCollation As Byte()
-        Get
-            Return Collation
-        End Get
-    End Property
-
-    Friend Shared ReadOnly Property TextEncoding As Encoding
-        Get
-            Return Latin1
-        End Get
-    End Property
 End Class
