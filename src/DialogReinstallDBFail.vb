@@ -1,16 +1,16 @@
 ''' <summary>
-''' Answer goes in G_DialogReInstallDB: 1 for OK, 2 for Cancel. Closing by the title bar leaves it
+''' Answer goes in G_DialogReInstallDB: vbOK or vbCancel. Closing by the title bar leaves it
 ''' unchanged.
 ''' </summary>
 Public Class DialogReinstallDBFail
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        G_DialogReInstallDB = 1
+        G_DialogReInstallDB = vbOK
         Me.Close()
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
-        G_DialogReInstallDB = 2
+        G_DialogReInstallDB = vbCancel
         Me.Close()
     End Sub
 

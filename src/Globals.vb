@@ -35,7 +35,7 @@ Module Globals
     ' The picture file that Frm_actualsize shows
     Public G_imageenlarge As String
 
-    ' Dialog answers: 1 for OK, 2 for Cancel
+    ' Dialog answers: vbOK or vbCancel
     Public G_DialogBackupDB As Integer
     Public G_DialogReInstallDB As Integer
 
