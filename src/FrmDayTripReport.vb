@@ -11,12 +11,9 @@ Public Class FrmDayTripReport
     End Sub
 
     Private Sub ByTripTitleToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByTripTitleToolStripButton.Click
-        Dim retQuery As String
-        Dim query As String = TitlevariableToolStripTextBox.Text
         ' Wraps the fragment in % wildcards and leaves the result in the box, so "Skye" becomes
         ' "%Skye%".
-        retQuery = "%" & query & "%"          ' This is a parameter for an SQL select query
-        TitlevariableToolStripTextBox.Text = retQuery
+        TitlevariableToolStripTextBox.Text = "%" & TitlevariableToolStripTextBox.Text & "%"          ' This is a parameter for an SQL select query
 
 Try
 ' Refills the table the report is bound to; on failure the report still redraws.

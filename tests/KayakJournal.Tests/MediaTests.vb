@@ -1,4 +1,4 @@
-' Jobs J7-J9: the image tabs, video 1 and the map drawing window, through Form1's menus.
+' The image tabs, video 1 and the map drawing window, through Form1's menus.
 Public Class MediaTests
 
     Private Shared Function MakePicture() As String

@@ -1,4 +1,4 @@
-' Job J10: Reports > Day trip report, and its filter by trip title.
+' Reports > Day trip report, and its filter by trip title.
 Public Class ReportTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports Kayak_Journal.Kayak_Journal_DataSetTableAdapters
 
-' Jobs J11, J12 and J14: what Form1's Load does at the start before the trips are shown.
+' Backup, re-install and the news check: what Form1's Load does at the start before the trips are shown.
 Public Class StartUpTests
     Implements IDisposable
 

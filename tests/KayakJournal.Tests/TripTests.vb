@@ -1,6 +1,6 @@
 Imports Kayak_Journal.Kayak_Journal_DataSetTableAdapters
 
-' Jobs J2-J4 through Form1, against the SQL Server stand-in.
+' Browsing, adding, saving and deleting trips through Form1, against the SQL Server stand-in.
 Public Class TripTests
 
     Private Shared Function Saved() As Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable

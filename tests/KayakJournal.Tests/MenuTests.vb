@@ -1,7 +1,8 @@
 Imports Kayak_Journal.Kayak_Journal_DataSetTableAdapters
 
-' The jobs that the first commit already held whole: J5, J6, J13, J15, J16 and J17.
-Public Class WholeJobTests
+' Form1's menu items: Duplicate, Find a Trip, the help items and View, About, Exit without
+' saving, and the kept size modes and caption visibility.
+Public Class MenuTests
 
     Private Shared Function Trips() As Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable
         Return New Kayak_JournalTableAdapter().GetData()
