@@ -1,12 +1,6 @@
-Imports Kayak_Journal.Kayak_Journal_DataSetTableAdapters
-
 ' Form1's menu items: Duplicate, Find a Trip, the help items and View, About, Exit without
 ' saving, and the kept size modes and caption visibility.
 Public Class MenuTests
-
-    Private Shared Function Trips() As Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable
-        Return New Kayak_JournalTableAdapter().GetData()
-    End Function
 
     <Fact>
     Public Sub DuplicateCopiesOnlyTheTickedFields()
@@ -32,7 +26,7 @@ Public Class MenuTests
             program.Finish(duplicating)
             program.Run(Sub() program.Form1.Kayak_JournalBindingNavigatorSaveItem.PerformClick())
         End Using
-        Dim copy = Trips()(1)
+        Dim copy = TheProgram.SavedTrips()(1)
         Assert.Equal("Original", copy.Title)
         Assert.Equal("Sunny", copy.Weather)
         Assert.Equal(New Date(2025, 6, 14), copy._Date)
@@ -102,7 +96,7 @@ Public Class MenuTests
             TheProgram.WaitFor(Function() program.Closed)
             Assert.True(program.Closed)
         End Using
-        Assert.Equal("Saved", Trips().Single().Title)
+        Assert.Equal("Saved", TheProgram.SavedTrips().Single().Title)
     End Sub
 
     <Fact>

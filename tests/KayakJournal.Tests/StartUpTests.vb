@@ -1,6 +1,5 @@
-Imports Kayak_Journal.Kayak_Journal_DataSetTableAdapters
-
-' Backup, re-install and the news check: what Form1's Load does at the start before the trips are shown.
+' Backup, re-install and the news check: what Form1's Load does at the start before the trips
+' are shown.
 Public Class StartUpTests
     Implements IDisposable
 
@@ -20,7 +19,7 @@ Public Class StartUpTests
     End Sub
 
     Private Shared Function Titles() As String()
-        Return New Kayak_JournalTableAdapter().GetData().Select(Function(t) t.Title).ToArray()
+        Return TheProgram.SavedTrips().Select(Function(t) t.Title).ToArray()
     End Function
 
     ' Starts the program with a flag set, answering the dialog that shows; gives that dialog.

@@ -12,6 +12,11 @@ Friend Class TheProgram
     ' The database file that the SQL Server stand-in opens for the program.
     Public Shared ReadOnly Database As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database1.mdf")
 
+    ' The trips now in the database, read through the program's own table adapter.
+    Public Shared Function SavedTrips() As Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable
+        Return New Kayak_Journal.Kayak_Journal_DataSetTableAdapters.Kayak_JournalTableAdapter().GetData()
+    End Function
+
     ' Starts the program on an empty database.
     Public Shared Function OnEmptyDatabase() As TheProgram
         File.Delete(Database)

@@ -3,16 +3,12 @@ Imports Kayak_Journal.Kayak_Journal_DataSetTableAdapters
 ' Browsing, adding, saving and deleting trips through Form1, against the SQL Server stand-in.
 Public Class TripTests
 
-    Private Shared Function Saved() As Kayak_Journal.Kayak_Journal_DataSet.Kayak_JournalDataTable
-        Return New Kayak_JournalTableAdapter().GetData()
-    End Function
-
     <Fact>
     Public Sub AnAddedTripIsSavedWithItsFormattedText()
         Using program = TheProgram.OnEmptyDatabase()
             program.AddTrip("Round Skye", "Calm all day")
         End Using
-        Dim trip = Saved().Single()
+        Dim trip = TheProgram.SavedTrips().Single()
         Assert.Equal("Round Skye", trip.Title)
         Assert.Equal("Calm all day", trip.Equipment)
         Assert.StartsWith("{\rtf", trip.MainText)
@@ -48,7 +44,7 @@ Public Class TripTests
                             form.Kayak_JournalBindingNavigatorSaveItem.PerformClick()
                         End Sub)
         End Using
-        Dim trips = Saved()
+        Dim trips = TheProgram.SavedTrips()
         Assert.Equal({"First", "Second, renamed"}, trips.Select(Function(t) t.Title).ToArray())
         Assert.Equal("first text, edited", trips(0).Equipment)
     End Sub
@@ -63,7 +59,7 @@ Public Class TripTests
             program.Finish(deleting)
             program.Run(Sub() program.Form1.Kayak_JournalBindingNavigatorSaveItem.PerformClick())
         End Using
-        Assert.Equal({"Kept"}, Saved().Select(Function(t) t.Title).ToArray())
+        Assert.Equal({"Kept"}, TheProgram.SavedTrips().Select(Function(t) t.Title).ToArray())
     End Sub
 
     <Fact>
@@ -96,7 +92,7 @@ Public Class TripTests
         Dim manager As New TableAdapterManager With {.Kayak_JournalTableAdapter = New Kayak_JournalTableAdapter()}
         Assert.Throws(Of DBConcurrencyException)(Sub() manager.UpdateAll(data))
 
-        Assert.Equal({"Changed behind"}, Saved().Select(Function(t) t.Title).ToArray())
+        Assert.Equal({"Changed behind"}, TheProgram.SavedTrips().Select(Function(t) t.Title).ToArray())
         Assert.True(data.HasChanges())
     End Sub
 End Class
